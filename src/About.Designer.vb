@@ -49,6 +49,7 @@ Partial Public Class About
         'OkBtn
         '
         Me.OkBtn.BackColor = System.Drawing.SystemColors.Control
+        Me.OkBtn.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OkBtn.Location = New System.Drawing.Point(176, 176)
         Me.OkBtn.Name = "OkBtn"
         Me.OkBtn.Size = New System.Drawing.Size(80, 24)

@@ -223,6 +223,7 @@ Partial Class Hojyo
         '
         Me.OkBtn.BackColor = System.Drawing.SystemColors.Control
         Me.OkBtn.Enabled = False
+        Me.OkBtn.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OkBtn.Location = New System.Drawing.Point(256, 376)
         Me.OkBtn.Name = "OkBtn"
         Me.OkBtn.Size = New System.Drawing.Size(88, 24)
@@ -232,6 +233,7 @@ Partial Class Hojyo
         'CancelBtn
         '
         Me.CancelBtn.BackColor = System.Drawing.SystemColors.Control
+        Me.CancelBtn.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CancelBtn.Location = New System.Drawing.Point(32, 376)
         Me.CancelBtn.Name = "CancelBtn"
         Me.CancelBtn.Size = New System.Drawing.Size(88, 24)

@@ -31,6 +31,7 @@ Partial Public Class About
         ' Owning it keeps the password dialog above this form, even when TopMost.
         Me.AddOwnedForm(PassForm)
         PassForm.ShowDialog()
+        PassForm.Dispose()
 
         'ﾊﾟｽﾜｰﾄﾞ設定不要の場合は処理無効
         If gMyPassWd = Cst_PassWd Then

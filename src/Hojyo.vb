@@ -227,7 +227,7 @@ Public Class Hojyo
     ''' <summary>
     ''' Only the text entries are cleared; the form and count choices stay as they are.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearBtn.Click
+    Private Sub ClearBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearBtn.Click
         If MessageBox.Show("入力をクリアしますか。", "LogicSiki", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             SahenTxt_1.Text = ""
             KigouCmb_1.Text = ""
